@@ -52,10 +52,9 @@ Public Partial Class MainForm
 		Dim u, y As Double 
 		Dim w As Double 
 
-		' Reads the displayed results, already rounded to two decimals, rather than the editable
-		' fields txtReifenumfang and txtUebersetzung.
-		y = txtUebersetzungErgebnis.Text
-		u = txtReifenUmfangErgebnis.Text
+		' Reads the editable fields of its own group, which the other two jobs fill.
+		y = txtUebersetzung.Text
+		u = txtReifenumfang.Text
 
 		' Travel per motor revolution: 81.68 mm circumference divided by ratio 3.00 gives 27.23
 		' mm.
