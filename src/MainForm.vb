@@ -12,6 +12,10 @@ Public Partial Class MainForm
 		Dim u As Double
 		
 		pi = 3.14159265358979
+		If Not IsNumeric(txtReifenDurchmesser.Text) Then
+			MsgBox("Bitte für den Reifendurchmesser eine Zahl eingeben.", MsgBoxStyle.Exclamation)
+			Exit Sub
+		End If
 		r = txtReifenDurchmesser.Text
 
 		u = pi * r
@@ -38,6 +42,10 @@ Public Partial Class MainForm
 	Sub BtnUebersetzungBerechnenClick(sender As Object, e As EventArgs)
 		Dim i, y As Double 
 
+		If Not IsNumeric(txtRitzel.Text) OrElse Not IsNumeric(txtZahnrad.Text) Then
+			MsgBox("Bitte für Motorritzel und Achszahnrad Zahlen eingeben.", MsgBoxStyle.Exclamation)
+			Exit Sub
+		End If
 		i = txtRitzel.Text
 		y = txtZahnrad.Text 
 
@@ -53,6 +61,10 @@ Public Partial Class MainForm
 		Dim w As Double 
 
 		' Reads the editable fields of its own group, which the other two jobs fill.
+		If Not IsNumeric(txtUebersetzung.Text) OrElse Not IsNumeric(txtReifenumfang.Text) Then
+			MsgBox("Bitte für Reifenumfang und Übersetzung Zahlen eingeben.", MsgBoxStyle.Exclamation)
+			Exit Sub
+		End If
 		y = txtUebersetzung.Text
 		u = txtReifenumfang.Text
 

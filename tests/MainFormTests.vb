@@ -21,6 +21,20 @@ Public Class MainFormTests
 		CType(Feld(name), Button).PerformClick()
 	End Sub
 
+	' Clicks and closes the message box that the click opens; True if one opened.
+	Private Function KlickenMitMeldung(name As String) As Boolean
+		Dim gemeldet = False
+		Dim uhr As New Timer With {.Interval = 100}
+		AddHandler uhr.Tick, Sub()
+			                     Dim meldung = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot form)
+			                     If meldung IsNot Nothing Then gemeldet = True : uhr.Stop() : meldung.Close()
+		                     End Sub
+		uhr.Start()
+		Klicken(name)
+		uhr.Dispose()
+		Return gemeldet
+	End Function
+
 	<Fact>
 	Public Sub StartZeigtTitelKopfbildUndIcon()
 		Assert.Equal("Slotcar Übersetzungs Rechner", form.Text)
@@ -34,6 +48,9 @@ Public Class MainFormTests
 		Klicken("btnUmfangBerechnen")
 		Assert.Equal(FormatNumber(81.68, 2), Feld("txtReifenUmfangErgebnis").Text)
 		Assert.Equal(FormatNumber(81.68, 2), Feld("txtReifenumfang").Text)
+		Feld("txtReifenDurchmesser").Text = ""
+		Assert.True(KlickenMitMeldung("btnUmfangBerechnen"))
+		Assert.Equal(FormatNumber(81.68, 2), Feld("txtReifenUmfangErgebnis").Text)
 	End Sub
 
 	<Fact>
@@ -43,6 +60,9 @@ Public Class MainFormTests
 		Klicken("btnUebersetzungBerechnen")
 		Assert.Equal(FormatNumber(3, 2), Feld("txtUebersetzungErgebnis").Text)
 		Assert.Equal(FormatNumber(3, 2), Feld("txtUebersetzung").Text)
+		Feld("txtZahnrad").Text = "x"
+		Assert.True(KlickenMitMeldung("btnUebersetzungBerechnen"))
+		Assert.Equal(FormatNumber(3, 2), Feld("txtUebersetzungErgebnis").Text)
 	End Sub
 
 	<Fact>
@@ -58,6 +78,9 @@ Public Class MainFormTests
 		Feld("txtReifenumfang").Text = "100"
 		Feld("txtUebersetzung").Text = "4"
 		Klicken("btnWegBerechnen")
+		Assert.Equal(FormatNumber(25, 2), Feld("txtWegErgebnis").Text)
+		Feld("txtReifenumfang").Text = ""
+		Assert.True(KlickenMitMeldung("btnWegBerechnen"))
 		Assert.Equal(FormatNumber(25, 2), Feld("txtWegErgebnis").Text)
 	End Sub
 
