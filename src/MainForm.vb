@@ -7,18 +7,16 @@ Public Partial Class MainForm
 	End Sub
 	
 	Sub BtnUmfangBerechnenClick(sender As Object, e As EventArgs)
-		Dim pi As Double
 		Dim r As Double
 		Dim u As Double
 		
-		pi = 3.14159265358979
 		If Not IsNumeric(txtReifenDurchmesser.Text) Then
 			MsgBox("Bitte für den Reifendurchmesser eine Zahl eingeben.", MsgBoxStyle.Exclamation)
 			Exit Sub
 		End If
 		r = txtReifenDurchmesser.Text
 
-		u = pi * r
+		u = Math.PI * r
 		txtReifenUmfangErgebnis.Text = FormatNumber(u, 2, , , True)
 		txtReifenumfang.Text = FormatNumber(u, 2, , , True)
 		txtRitzel.Focus()
