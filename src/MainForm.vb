@@ -7,18 +7,18 @@ Public Partial Class MainForm
 	End Sub
 	
 	Sub BtnUmfangBerechnenClick(sender As Object, e As EventArgs)
-		Dim r As Double
-		Dim u As Double
+		Dim durchmesser As Double
+		Dim umfang As Double
 		
 		If Not IsNumeric(txtReifenDurchmesser.Text) Then
 			MsgBox("Bitte für den Reifendurchmesser eine Zahl eingeben.", MsgBoxStyle.Exclamation)
 			Exit Sub
 		End If
-		r = txtReifenDurchmesser.Text
+		durchmesser = txtReifenDurchmesser.Text
 
-		u = Math.PI * r
-		txtReifenUmfangErgebnis.Text = FormatNumber(u, 2, , , True)
-		txtReifenumfang.Text = FormatNumber(u, 2, , , True)
+		umfang = Math.PI * durchmesser
+		txtReifenUmfangErgebnis.Text = FormatNumber(umfang, 2, , , True)
+		txtReifenumfang.Text = FormatNumber(umfang, 2, , , True)
 		txtRitzel.Focus()
 	End Sub
 	Sub BtnCloseClick(sender As Object, e As EventArgs)
@@ -38,38 +38,38 @@ Public Partial Class MainForm
 		txtReifenDurchmesser.Focus()
 	End Sub
 	Sub BtnUebersetzungBerechnenClick(sender As Object, e As EventArgs)
-		Dim i, y As Double 
+		Dim ritzel, zahnrad, uebersetzung As Double
 
 		If Not IsNumeric(txtRitzel.Text) OrElse Not IsNumeric(txtZahnrad.Text) Then
 			MsgBox("Bitte für Motorritzel und Achszahnrad Zahlen eingeben.", MsgBoxStyle.Exclamation)
 			Exit Sub
 		End If
-		i = txtRitzel.Text
-		y = txtZahnrad.Text 
+		ritzel = txtRitzel.Text
+		zahnrad = txtZahnrad.Text
 
 		' The ratio is axle teeth over pinion teeth, e.g. 27 / 9 = 3.00; a zero pinion gives
 		' Infinity, not an error.
-		y = y / i
-		txtUebersetzungErgebnis.Text = FormatNumber(y, 2, , , True)
-		txtUebersetzung.Text = FormatNumber(y, 2, , , True)
+		uebersetzung = zahnrad / ritzel
+		txtUebersetzungErgebnis.Text = FormatNumber(uebersetzung, 2, , , True)
+		txtUebersetzung.Text = FormatNumber(uebersetzung, 2, , , True)
 		btnWegBerechnen.Focus()
 	End Sub
 	Sub BtnWegBerechnenClick(sender As Object, e As EventArgs)
-		Dim u, y As Double 
-		Dim w As Double 
+		Dim umfang, uebersetzung As Double
+		Dim weg As Double
 
 		' Reads the editable fields of its own group, which the other two jobs fill.
 		If Not IsNumeric(txtUebersetzung.Text) OrElse Not IsNumeric(txtReifenumfang.Text) Then
 			MsgBox("Bitte für Reifenumfang und Übersetzung Zahlen eingeben.", MsgBoxStyle.Exclamation)
 			Exit Sub
 		End If
-		y = txtUebersetzung.Text
-		u = txtReifenumfang.Text
+		uebersetzung = txtUebersetzung.Text
+		umfang = txtReifenumfang.Text
 
 		' Travel per motor revolution: 81.68 mm circumference divided by ratio 3.00 gives 27.23
 		' mm.
-		w = u / y
-		txtWegErgebnis.Text = FormatNumber(w, 2, , , True)
+		weg = umfang / uebersetzung
+		txtWegErgebnis.Text = FormatNumber(weg, 2, , , True)
 		btnNeueRechnung.Focus()
 	End Sub
 End Class
